@@ -1,0 +1,56 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents BtnHangUp As System.Windows.Forms.Button
+    Public WithEvents BtnDial As System.Windows.Forms.Button
+    Public WithEvents BtnDialPadNo As System.Windows.Forms.Button
+    Public WithEvents ListIncomingCallIds As System.Windows.Forms.ListBox
+    Public WithEvents ListIncomingCall As System.Windows.Forms.ListBox
+    Public WithEvents CheckPlayRingTone As System.Windows.Forms.CheckBox
+    Public WithEvents BtnDialPad0 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPadStar As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad9 As System.Windows.Forms.Button
+    Public WithEvents BtnReject As System.Windows.Forms.Button
+    Public WithEvents BtnAccept As System.Windows.Forms.Button
+    Public WithEvents CheckSpkMute As System.Windows.Forms.CheckBox
+    Public WithEvents BtnClearLog As System.Windows.Forms.Button
+    Public WithEvents ListStatusLog As System.Windows.Forms.ListBox
+    Public WithEvents CheckMuteMic As System.Windows.Forms.CheckBox
+    Public WithEvents BtnSaveToWaveFile As System.Windows.Forms.Button
+    Public WithEvents MoreSettings As System.Windows.Forms.GroupBox
+    Public WithEvents CheckRegisterToProxy As System.Windows.Forms.CheckBox
+    Public WithEvents ProgressTimer As System.Windows.Forms.Timer
+    Public WithEvents BtnDialPad8 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad7 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad6 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad5 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad4 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad3 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad2 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad1 As System.Windows.Forms.Button
+    Public WithEvents EditPhoneNo As System.Windows.Forms.TextBox
+    Public WithEvents EditSaveFileName As System.Windows.Forms.TextBox
+    Public WithEvents BtnPlayPause As System.Windows.Forms.Button
+    Public WithEvents BtnPlayForward As System.Windows.Forms.Button
+    Public WithEvents BtnPlayRewind As System.Windows.Forms.Button
+    Public WithEvents EditPlayFileName As System.Windows.Forms.TextBox
+    Public WithEvents Frame9 As System.Windows.Forms.GroupBox
+    Public WithEvents BtnSetPlayFile As System.Windows.Forms.Button
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents CheckStartRecording As System.Windows.Forms.CheckBox
+    Public WithEvents ComboAudioIn As System.Windows.Forms.ComboBox
+    Public WithEvents ComboAudioOut As System.Windows.Forms.ComboBox
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Frame5 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckAGC As System.Windows.Forms.CheckBox
+    Public WithEvents CheckDisturb As System.Windows.Forms.CheckBox
+    Public WithEvents CheckMicBoost As System.Windows.Forms.CheckBox
+    Public WithEvents CheckEchoCancel As System.Windows.Forms.CheckBox
+    Public WithEvents CheckG711A As System.Windows.Forms.CheckBox
+    Public WithEvents CheckiLBC As System.Windows.Forms.CheckBox
+    Public WithEvents CheckGSM610 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer As System.Windows.Forms.Button
+    Public WithEvents TimerTick As System.Windows.Forms.Timer
+    Public WithEvents Frame6 As System.Windows.Forms.GroupBox
+End Class
