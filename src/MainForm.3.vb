@@ -245,6 +245,13 @@ call2:
             Me.Dispose()
         End If
 
+        ' One entry per line, the first selected, so that the line handlers have a line before the
+        ' phone is online; TimerTick keeps them up to date.
+        For nLine As Integer = 1 To Val(EditTotalLine.Text)
+            ListLines.Items.Add("Line-" & nLine & " : FREE")
+        Next
+        ListLines.SelectedIndex = 0
+
         ' wide keeps the form width used at startup.
         wide = 324
         Me.Width = wide
@@ -722,7 +729,7 @@ call3:
         End If
         telCheck.CheckState = ReadINI("System", "usetel", fileName2)
         CheckBox1.CheckState = ReadINI("System", "randomport", fileName2)
-        portLabel.Text = ReadINI("System", "portnuumber", fileName2)
+        portLabel.Text = ReadINI("System", "portnumber", fileName2)
         If portLabel.Text = "" Then
             portLabel.Text = "5560"
         End If

@@ -736,4 +736,66 @@ Partial Public Class MainForm
     Private Sub NoRingChk_CheckedChanged(sender As Object, e As EventArgs) Handles NoRingChk.CheckedChanged
 
     End Sub
+
+    ''' <summary>
+    ''' The first line, of m_nTotalLine, that the SIP control does not report busy; -1 when none is free.
+    ''' </summary>
+    Private Function FindLine() As Integer
+        For nLine As Integer = 0 To m_nTotalLine - 1
+            If Not VaxSIPUserAgentOCX.IsLineBusy(nLine) Then Return nLine
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>
+    ''' Logs the status and shows it in statlb, whose TextChanged handler acts on it.
+    ''' </summary>
+    Private Sub AddToStatusLog(ByVal sStatus As String)
+        ListStatusLog.Items.Add(sStatus)
+        statlb.Text = sStatus
+    End Sub
+
+    ''' <summary>
+    ''' The first entry of each combo stands for the default device (index -1 for the control).
+    ''' </summary>
+    Private Sub UpdateSoundDevices()
+        ComboAudioIn.Items.Clear()
+        ComboAudioOut.Items.Clear()
+        ComboAudioIn.Items.Add("Default Device")
+        ComboAudioOut.Items.Add("Default Device")
+        For nDevice As Integer = 0 To VaxSIPUserAgentOCX.GetAudioInDevTotal() - 1
+            ComboAudioIn.Items.Add(VaxSIPUserAgentOCX.GetAudioInDevName(nDevice))
+        Next
+        For nDevice As Integer = 0 To VaxSIPUserAgentOCX.GetAudioOutDevTotal() - 1
+            ComboAudioOut.Items.Add(VaxSIPUserAgentOCX.GetAudioOutDevName(nDevice))
+        Next
+        ComboAudioIn.SelectedIndex = 0
+        ComboAudioOut.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' The statuses in id order, so the combo index is the status id.
+    ''' </summary>
+    Private Sub UpdateStatusCombo()
+        ComboMyChatStatus.Items.Clear()
+        For nStatus As Integer = 0 To 4
+            ComboMyChatStatus.Items.Add(GetStatusText(nStatus))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Each second while online: every line's state, FREE or BUSY as the SIP control reports it, into
+    ''' ListLines, and lines 1 and 2 into cidLine1 and cidLine2.
+    ''' </summary>
+    Private Sub TimerTick_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTick.Tick
+        Dim sLine As String
+        For nLine As Integer = 0 To m_nTotalLine - 1
+            sLine = "Line-" & Trim(Str(nLine + 1)) & " : FREE"
+            If VaxSIPUserAgentOCX.IsLineBusy(nLine) Then sLine = "Line-" & Trim(Str(nLine + 1)) & " : BUSY"
+            If nLine = ListLines.Items.Count Then ListLines.Items.Add(sLine)
+            If ListLines.Items(nLine) <> sLine Then ListLines.Items(nLine) = sLine
+        Next
+        cidLine1.Text = ListLines.Items(0)
+        cidLine2.Text = ListLines.Items(1)
+    End Sub
 End Class

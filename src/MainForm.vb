@@ -22,7 +22,7 @@ Partial Public Class MainForm
     ''' path with characters outside it cannot be opened. hModule only matters with SND_RESOURCE, so
     ''' pass 0 for file names. The call returns False when the sound cannot be played.
     ''' </summary>
-    Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszName As String, ByVal hModule As Integer, ByVal dwFlags As Integer) As Boolean
+    Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpszName As String, ByVal hModule As Integer, ByVal dwFlags As Integer) As Boolean
     ''' <summary>
     ''' This is an Integer rather than a Short because &amp;H20000 is above the Short maximum of
     ''' 32767. Flags are combined with Or, so SND_FILENAME Or SND_ASYNC Or SND_LOOP Or SND_NODEFAULT

@@ -1,0 +1,75 @@
+''' <summary>
+''' The program's settings files are Windows profile (ini) files: "[Section]" lines, each followed
+''' by its "Key=Value" lines. Sections and keys match without regard to case, as the profile
+''' functions do, so a key written as "SipProxy" is read back as "SIPProxy".
+''' </summary>
+Module IniFile
+
+    ''' <summary>
+    ''' A missing file, section or key reads as "".
+    ''' </summary>
+    Public Function ReadINI(ByVal Section As String, ByVal KeyName As String, ByVal FileName As String) As String
+        ReadINI = ""
+        If Not CheckIni(FileName) Then Exit Function
+        Dim sSection As String = ""
+        For Each sLine As String In System.IO.File.ReadAllLines(FileName)
+            sLine = Trim(sLine)
+            If sLine.StartsWith("[") And sLine.EndsWith("]") Then
+                sSection = Trim(Mid(sLine, 2, Len(sLine) - 2))
+            ElseIf StrComp(sSection, Section, CompareMethod.Text) = 0 And InStr(sLine, "=") > 0 Then
+                If StrComp(Trim(Left(sLine, InStr(sLine, "=") - 1)), KeyName, CompareMethod.Text) = 0 Then
+                    Return Trim(Mid(sLine, InStr(sLine, "=") + 1))
+                End If
+            End If
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Replaces the key's value, or adds the key at the end of its section, or the section at the
+    ''' end of the file; the file is created when it is missing.
+    ''' </summary>
+    Public Sub WriteINI(ByVal Section As String, ByVal KeyName As String, ByVal Value As String, ByVal FileName As String)
+        Dim lines As New List(Of String)
+        If CheckIni(FileName) Then lines.AddRange(System.IO.File.ReadAllLines(FileName))
+        Dim nSectionEnd As Integer = -1
+        Dim bInSection As Boolean = False
+        For n As Integer = 0 To lines.Count - 1
+            Dim sLine As String = Trim(lines(n))
+            If sLine.StartsWith("[") And sLine.EndsWith("]") Then
+                bInSection = StrComp(Trim(Mid(sLine, 2, Len(sLine) - 2)), Section, CompareMethod.Text) = 0
+                If bInSection Then nSectionEnd = n + 1
+            ElseIf bInSection And InStr(sLine, "=") > 0 Then
+                If StrComp(Trim(Left(sLine, InStr(sLine, "=") - 1)), KeyName, CompareMethod.Text) = 0 Then
+                    lines(n) = KeyName & "=" & Value
+                    System.IO.File.WriteAllLines(FileName, lines)
+                    Exit Sub
+                End If
+                nSectionEnd = n + 1
+            End If
+        Next
+        If nSectionEnd = -1 Then
+            lines.Add("[" & Section & "]")
+            nSectionEnd = lines.Count
+        End If
+        lines.Insert(nSectionEnd, KeyName & "=" & Value)
+        System.IO.File.WriteAllLines(FileName, lines)
+    End Sub
+
+    ''' <summary>
+    ''' Tells whether the settings file is there.
+    ''' </summary>
+    Public Function CheckIni(ByVal FileName As String) As Boolean
+        Return System.IO.File.Exists(FileName)
+    End Function
+
+    ''' <summary>
+    ''' Adds the lines of C:\SpPhone\bin\ &amp; name &amp; ext to the combo; nothing when the file is missing.
+    ''' </summary>
+    Public Sub LoadComboBox(ByVal Combo As ComboBox, ByVal Name As String, ByVal Ext As String)
+        Dim sFile As String = "C:\SpPhone\bin\" & Name & Ext
+        If Not CheckIni(sFile) Then Exit Sub
+        For Each sLine As String In System.IO.File.ReadAllLines(sFile)
+            If sLine <> "" Then Combo.Items.Add(sLine)
+        Next
+    End Sub
+End Module
