@@ -369,6 +369,7 @@ Partial Public Class MainForm
 
 
         keyval = "1"
+        milTxT.Text = now.ToString("MMddHHmmss")
 
         ' Eight comma-separated fields with no quoting, so a comma inside any field, such as the
         ' caller name, shifts the columns after it.

@@ -170,6 +170,7 @@ call2:
             namee = "NA"
         End If
         what = "2"
+        milTxT.Text = q.ToString("MMddHHmmss")
         ' Columns: milTxT, number, 0, name, date, time, direction "M", then "2".
         Dim varCalllog = milTxT.Text & "," & cidLogNum2.Text & ",0," & Trim(namee) & "," & formatteddate & "," & formattedtime & "," & wdir & "," & what
 
@@ -247,7 +248,8 @@ call2:
 
         ' One entry per line, the first selected, so that the line handlers have a line before the
         ' phone is online; TimerTick keeps them up to date.
-        For nLine As Integer = 1 To Val(EditTotalLine.Text)
+        m_nTotalLine = Val(EditTotalLine.Text)
+        For nLine As Integer = 1 To m_nTotalLine
             ListLines.Items.Add("Line-" & nLine & " : FREE")
         Next
         ListLines.SelectedIndex = 0
@@ -435,6 +437,19 @@ call3:
     Private Sub VaxSIPUserAgentOCX_OnFailToTransfer(ByVal sender As System.Object, ByVal e As AxVAXSIPUSERAGENTOCXLib._DVaxSIPUserAgentOCXEvents_OnFailToTransferEvent) Handles VaxSIPUserAgentOCX.OnFailToTransfer
         AddToStatusLog("Fail to Transfer: " & e.reasonPhrase)
 
+    End Sub
+
+    'Event handler for OnDisconnectCall event of VaxSIPUserAgentOCX
+    'This event is triggered when the remote party ends the call; statlb hangs the line up and logs it
+    Private Sub VaxSIPUserAgentOCX_OnDisconnectCall(ByVal sender As System.Object, ByVal e As AxVAXSIPUSERAGENTOCXLib._DVaxSIPUserAgentOCXEvents_OnDisconnectCallEvent) Handles VaxSIPUserAgentOCX.OnDisconnectCall
+        ListLines.SelectedIndex = e.lineNo
+        AddToStatusLog("Disconnected")
+    End Sub
+
+    'Event handler for OnFailToConnect event of VaxSIPUserAgentOCX
+    'This event is triggered when the far end refuses the call
+    Private Sub VaxSIPUserAgentOCX_OnFailToConnect(ByVal sender As System.Object, ByVal e As AxVAXSIPUSERAGENTOCXLib._DVaxSIPUserAgentOCXEvents_OnFailToConnectEvent) Handles VaxSIPUserAgentOCX.OnFailToConnect
+        AddToStatusLog("Line-" & Str(e.lineNo + 1) & ": Response: " & e.reasonPhrase)
     End Sub
 
     'Event handler for CheckAllowListenConf Checkbox.

@@ -54,6 +54,7 @@ Partial Public Class MainForm
         i = "2"
 
         Dim Trans As String
+        milTxT.Text = DateAndTime.ToString("MMddHHmmss")
         ' Record order: milTxT, number, duration, name, MM/dd/yy, hh:mm tt, direction, line.
         ' Fields are not quoted, so a comma in any value shifts the columns after it.
         Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Trim(namee) & "," & shortDate & "," & shortTime & "," & wdir & "," & i
@@ -202,6 +203,7 @@ Partial Public Class MainForm
 
         i = "1"
         Dim Trans As String
+        milTxT.Text = DateAndTime.ToString("MMddHHmmss")
         Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Trim(namee) & "," & shortDate & "," & shortTime & "," & wdir & "," & i
         Dim CallFile As String
 
@@ -602,6 +604,7 @@ Partial Public Class MainForm
 
 
         Dim Trans As String
+        milTxT.Text = DateAndTime.ToString("MMddHHmmss")
         Trans = milTxT.Text & "," & callstate & "," & calllenLab.Text & "," & Trim(namee) & "," & shortDate & "," & shortTime & "," & wdir & "," & i
         Dim CallFile As String
 
@@ -781,6 +784,14 @@ Partial Public Class MainForm
         For nStatus As Integer = 0 To 4
             ComboMyChatStatus.Items.Add(GetStatusText(nStatus))
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Starts the ring of a call that OnIncomingCall left to this timer, once.
+    ''' </summary>
+    Private Sub AnswerTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnswerTimer.Tick
+        AnswerTimer.Enabled = False
+        StartTone()
     End Sub
 
     ''' <summary>

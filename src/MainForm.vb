@@ -61,7 +61,7 @@ Partial Public Class MainForm
     Private m_arrayListenLeftSpk() As Boolean        'Sets if user can listen from left channel of the Speaker device
     Private m_arrayListenRightSpk() As Boolean       'Sets if user can listen from right channel of the Speaker device
     Private namee As String
-    Private calleridring As String
+    Private calleridring As String = ""
     Private ringpath As String
     Private wdir As String
     Private i As String

@@ -60,7 +60,8 @@ Public Module Phone
             open.Add(f)
         Next
         For Each f As Form In open
-            If f.GetType().Name = "MessageBoxForm" Then
+            If f.GetType().Name = "MessageBoxForm" And f.Tag Is Nothing Then
+                f.Tag = "closed"
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.Close()
             End If
@@ -90,7 +91,12 @@ Public Module Phone
             Next
         End If
         Dim forms = TasPhone.My.MyProject.Forms
-        If forms.MainForm IsNot Nothing Then forms.MainForm.Dispose()
+        If forms.MainForm IsNot Nothing Then
+            For Each timer As Reflection.FieldInfo In GetType(TasPhone.MainForm).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                If timer.FieldType Is GetType(System.Windows.Forms.Timer) Then CType(timer.GetValue(forms.MainForm), System.Windows.Forms.Timer).Stop()
+            Next
+            forms.MainForm.Dispose()
+        End If
         forms.MainForm = Nothing
         Dim main As TasPhone.MainForm = forms.MainForm
         main.Show()
