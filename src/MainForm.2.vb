@@ -537,5 +537,22 @@ Partial Public Class MainForm
         End If
     End Sub
 
+    Private Sub BtnPlayPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPlayPause.Click
+        Dim nSelectedLine As Integer = ListLines.SelectedIndex
+        Dim bSuccess As Boolean = VaxSIPUserAgentOCX.PlayWavePause(nSelectedLine)
+        If bSuccess = False Then
+            ErrorMessages()
+        End If
+    End Sub
+
+    Private Sub BtnPlayForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPlayForward.Click
+        Dim nSelectedLine As Integer = ListLines.SelectedIndex
+        ' Steps on 2 from the current play position.
+        Dim bSuccess As Boolean = VaxSIPUserAgentOCX.PlayWaveSkipTo(nSelectedLine, VaxSIPUserAgentOCX.PlayWavePosition(nSelectedLine) + 2)
+        If bSuccess = False Then
+            ErrorMessages()
+        End If
+    End Sub
+
 #End Region
 End Class

@@ -452,6 +452,97 @@ call3:
         AddToStatusLog("Line-" & Str(e.lineNo + 1) & ": Response: " & e.reasonPhrase)
     End Sub
 
+    'Event handler for CheckStartRecording Checkbox.
+    'Starts recording the selected line into a .wav in the recordings folder, which hang-up saves
+    'and renames; unchecking stops the recording.
+    Private Sub CheckStartRecording_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckStartRecording.CheckedChanged
+        Dim nSelectLine As Integer = ListLines.SelectedIndex
+        If CheckStartRecording.Checked = False Then
+            VaxSIPUserAgentOCX.StopRecording(nSelectLine)
+            Exit Sub
+        End If
+        If Not VaxSIPUserAgentOCX.StartRecording(nSelectLine) Then
+            ErrorMessages()
+            CheckStartRecording.Checked = False
+            Exit Sub
+        End If
+        recordNameTxT.Text = Now.ToString("MMddyyHHmmss") & ".wav"
+        EditSaveFileName.Text = Trim(filePathTxt.Text) & "\" & recordNameTxT.Text
+    End Sub
+
+    'Event handler for CheckSpkMute Checkbox.
+    Private Sub CheckSpkMute_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckSpkMute.CheckedChanged
+        If Not VaxSIPUserAgentOCX.MuteSpk(CheckSpkMute.Checked) Then
+            ErrorMessages()
+        End If
+    End Sub
+
+    'Event handler for CheckMuteMic Checkbox.
+    Private Sub CheckMuteMic_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckMuteMic.CheckedChanged
+        If Not VaxSIPUserAgentOCX.MuteMic(CheckMuteMic.Checked) Then
+            ErrorMessages()
+        End If
+    End Sub
+
+    'Shows the speaker and mic levels while online.
+    Private Sub ProgressTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgressTimer.Tick
+        SpkProgBar.Value = VaxSIPUserAgentOCX.GetSpkSoundLevel()
+        MicProgBar.Value = VaxSIPUserAgentOCX.GetMicSoundLevel()
+    End Sub
+
+    'The voice settings below are passed to VaxSIPUserAgentOCX without an error message, as FirstStart
+    'and the designer set some of them before the phone is online.
+    Private Sub CheckAGC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckAGC.CheckedChanged
+        If CheckAGC.Checked Then
+            VaxSIPUserAgentOCX.EnableAGC()
+        Else
+            VaxSIPUserAgentOCX.DisableAGC()
+        End If
+    End Sub
+
+    Private Sub CheckMicBoost_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckMicBoost.CheckedChanged
+        If CheckMicBoost.Checked Then
+            VaxSIPUserAgentOCX.EnableMicBoost()
+        Else
+            VaxSIPUserAgentOCX.DisableMicBoost()
+        End If
+    End Sub
+
+    Private Sub CheckEchoCancel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEchoCancel.CheckedChanged
+        If CheckEchoCancel.Checked Then
+            VaxSIPUserAgentOCX.EnableEchoNoiseCancellation()
+        Else
+            VaxSIPUserAgentOCX.DisableEchoNoiseCancellation()
+        End If
+    End Sub
+
+    Private Sub CheckDisturb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckDisturb.CheckedChanged
+        If CheckDisturb.Checked Then
+            VaxSIPUserAgentOCX.EnableDonotDisturb()
+        Else
+            VaxSIPUserAgentOCX.DisableDonotDisturb()
+        End If
+    End Sub
+
+    Private Sub CheckPlayRingTone_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckPlayRingTone.CheckedChanged
+        If CheckPlayRingTone.Checked Then
+            VaxSIPUserAgentOCX.EnablePlayRingTone()
+        Else
+            VaxSIPUserAgentOCX.DisablePlayRingTone()
+        End If
+    End Sub
+
+    'Event handler for the codec Checkboxes, with the codec numbers that BtnOnline selects:
+    'GSM 6.10 = 0, iLBC = 1, G711 A-LAW = 2, G711 U-LAW = 3, G729 = 4.
+    Private Sub CheckCodec_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckGSM610.CheckedChanged, CheckiLBC.CheckedChanged, CheckG711A.CheckedChanged, CheckG711U.CheckedChanged, CheckG729.CheckedChanged
+        Dim nCodec As Integer = Array.IndexOf(New CheckBox() {CheckGSM610, CheckiLBC, CheckG711A, CheckG711U, CheckG729}, sender)
+        If sender.Checked Then
+            VaxSIPUserAgentOCX.SelectVoiceCodec(nCodec)
+        Else
+            VaxSIPUserAgentOCX.DeselectVoiceCodec(nCodec)
+        End If
+    End Sub
+
     'Event handler for CheckAllowListenConf Checkbox.
     'When enabled, the PC will be able to hear the conference
     Private Sub CheckAllowListenConf_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckAllowListenConf.CheckedChanged
@@ -542,7 +633,8 @@ call3:
             Exit Sub
         End If
 
-        If Not VaxSIPUserAgentOCX.ChatRemoveContact(ListChatContact.Items(ListChatContact.SelectedIndex)) Then
+        ' The contact's name, without the " [status]" that OnChatContactStatus adds to the item.
+        If Not VaxSIPUserAgentOCX.ChatRemoveContact(Split(ListChatContact.Items(ListChatContact.SelectedIndex), " [")(0)) Then
             ErrorMessages()
             Exit Sub
         Else
@@ -649,7 +741,8 @@ call3:
     'user can specify the destination in EditForwardCallPhoneNo textbox.
     Private Sub CheckForwardCall_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForwardCall.CheckedChanged
 
-        If EditForwardCallPhoneNo.Text = "" Then
+        ' Only checking needs a number; the unchecking below raises this handler again.
+        If EditForwardCallPhoneNo.Text = "" And CheckForwardCall.Checked Then
             MsgBox("Please enter a phone number.")
             CheckForwardCall.Checked = False
             Exit Sub

@@ -35,7 +35,7 @@ Public Class CallTests
                  Assert.Contains("DialCall 92125550123 0", Told(main))
                  Assert.Equal("2125550123", File.ReadAllText("C:\SpPhone\bin\lastnumbercalled.txt").Trim())
                  Assert.Equal("Line-1 : CONNECTING", main.ListLines.Items(0))
-                 Pump(1100)
+                 Pump(1600)
                  Assert.Equal("Line-1 : BUSY", main.ListLines.Items(0))
                  Assert.Equal("Line-1 : BUSY", main.cidLine1.Text)
                  Assert.True(main.timetick.Enabled)

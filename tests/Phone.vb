@@ -90,6 +90,7 @@ Public Module Phone
                 File.WriteAllText(kv.Key, kv.Value)
             Next
         End If
+        Messages.Clear()
         Dim forms = TasPhone.My.MyProject.Forms
         If forms.MainForm IsNot Nothing Then
             For Each timer As Reflection.FieldInfo In GetType(TasPhone.MainForm).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -104,7 +105,6 @@ Public Module Phone
             Pump(50)
         End While
         main.StartUpTimer.Enabled = startUp
-        Messages.Clear()
         Return main
     End Function
 
