@@ -92,13 +92,15 @@ Public Module Phone
         End If
         Messages.Clear()
         Dim forms = TasPhone.My.MyProject.Forms
-        If forms.MainForm IsNot Nothing Then
-            For Each timer As Reflection.FieldInfo In GetType(TasPhone.MainForm).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-                If timer.FieldType Is GetType(System.Windows.Forms.Timer) Then CType(timer.GetValue(forms.MainForm), System.Windows.Forms.Timer).Stop()
+        For Each field As FieldInfo In forms.GetType().GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim old As Form = TryCast(field.GetValue(forms), Form)
+            If old Is Nothing Then Continue For
+            For Each timer As FieldInfo In old.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                If timer.FieldType Is GetType(System.Windows.Forms.Timer) Then CType(timer.GetValue(old), System.Windows.Forms.Timer).Stop()
             Next
-            forms.MainForm.Dispose()
-        End If
-        forms.MainForm = Nothing
+            old.Dispose()
+            field.SetValue(forms, Nothing)
+        Next
         Dim main As TasPhone.MainForm = forms.MainForm
         main.Show()
         While main.FirstStart.Enabled
