@@ -13,14 +13,6 @@ Public Class CallTests
         c.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(key)})
     End Sub
 
-    Private Shared Function Dialed(ByVal number As String) As TasPhone.MainForm
-        Dim main = Online()
-        main.EditPhoneNo.Text = number
-        main.BtnDial.PerformClick()
-        Pump(1100)
-        Return main
-    End Function
-
     <Fact>
     Public Sub DialKeepsDigitsAddsPrefixAndShowsTheLineBusy()
         OnUI(Sub()

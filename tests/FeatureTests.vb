@@ -1,14 +1,6 @@
 ''' <summary>Jobs 14 to 22: recording, sound and voice settings, conference, chat, forwarding, play-wave, click-to-call and clipboard.</summary>
 Public Class FeatureTests
 
-    Private Shared Function Dialed(ByVal number As String) As TasPhone.MainForm
-        Dim main = Online()
-        main.EditPhoneNo.Text = number
-        main.BtnDial.PerformClick()
-        Pump(1100)
-        Return main
-    End Function
-
     <Fact>
     Public Sub RecordedCallIsSavedUnderItsNameAtHangUp()
         OnUI(Sub()

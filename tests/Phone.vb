@@ -121,6 +121,15 @@ Public Module Phone
         Return main
     End Function
 
+    ''' <summary>Online, with a call dialed on line 1 and the line shown busy.</summary>
+    Public Function Dialed(ByVal number As String) As TasPhone.MainForm
+        Dim main = Online()
+        main.EditPhoneNo.Text = number
+        main.BtnDial.PerformClick()
+        Pump(1100)
+        Return main
+    End Function
+
     ''' <summary>Clicks a control that has no PerformClick, as the mouse does.</summary>
     Public Sub ClickOn(ByVal c As Control)
         c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
