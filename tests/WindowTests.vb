@@ -49,6 +49,9 @@ Public Class WindowTests
                  Assert.Contains("User: 2125550100", text)
                  Assert.Contains("Domain: sip.localhost", text)
                  Assert.Contains("Status: Online", text)
+                 main.cusNumber.Enabled = False
+                 main.showsipLab.GetType().GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.showsipLab, New Object() {EventArgs.Empty})
+                 Assert.True(main.cusNumber.Enabled)
              End Sub)
     End Sub
 
