@@ -11,17 +11,10 @@ Module IniFile
     Public Function ReadINI(ByVal Section As String, ByVal KeyName As String, ByVal FileName As String) As String
         ReadINI = ""
         If Not CheckIni(FileName) Then Exit Function
-        Dim sSection As String = ""
-        For Each sLine As String In System.IO.File.ReadAllLines(FileName)
-            sLine = Trim(sLine)
-            If sLine.StartsWith("[") And sLine.EndsWith("]") Then
-                sSection = Trim(Mid(sLine, 2, Len(sLine) - 2))
-            ElseIf StrComp(sSection, Section, CompareMethod.Text) = 0 And InStr(sLine, "=") > 0 Then
-                If StrComp(Trim(Left(sLine, InStr(sLine, "=") - 1)), KeyName, CompareMethod.Text) = 0 Then
-                    Return Trim(Mid(sLine, InStr(sLine, "=") + 1))
-                End If
-            End If
-        Next
+        Dim lines As New List(Of String)(System.IO.File.ReadAllLines(FileName))
+        Dim nSectionEnd As Integer
+        Dim nKey As Integer = FindKey(lines, Section, KeyName, nSectionEnd)
+        If nKey <> -1 Then ReadINI = Trim(Mid(lines(nKey), InStr(lines(nKey), "=") + 1))
     End Function
 
     ''' <summary>
@@ -31,29 +24,38 @@ Module IniFile
     Public Sub WriteINI(ByVal Section As String, ByVal KeyName As String, ByVal Value As String, ByVal FileName As String)
         Dim lines As New List(Of String)
         If CheckIni(FileName) Then lines.AddRange(System.IO.File.ReadAllLines(FileName))
-        Dim nSectionEnd As Integer = -1
+        Dim nSectionEnd As Integer
+        Dim nKey As Integer = FindKey(lines, Section, KeyName, nSectionEnd)
+        If nKey <> -1 Then
+            lines(nKey) = KeyName & "=" & Value
+        ElseIf nSectionEnd = -1 Then
+            lines.Add("[" & Section & "]")
+            lines.Add(KeyName & "=" & Value)
+        Else
+            lines.Insert(nSectionEnd, KeyName & "=" & Value)
+        End If
+        System.IO.File.WriteAllLines(FileName, lines)
+    End Sub
+
+    ''' <summary>
+    ''' The index of the section's key line, or -1 with nSectionEnd set to the line after the
+    ''' section's last key (-1 when the section is missing).
+    ''' </summary>
+    Private Function FindKey(ByVal lines As List(Of String), ByVal Section As String, ByVal KeyName As String, ByRef nSectionEnd As Integer) As Integer
         Dim bInSection As Boolean = False
+        nSectionEnd = -1
         For n As Integer = 0 To lines.Count - 1
             Dim sLine As String = Trim(lines(n))
             If sLine.StartsWith("[") And sLine.EndsWith("]") Then
                 bInSection = StrComp(Trim(Mid(sLine, 2, Len(sLine) - 2)), Section, CompareMethod.Text) = 0
                 If bInSection Then nSectionEnd = n + 1
             ElseIf bInSection And InStr(sLine, "=") > 0 Then
-                If StrComp(Trim(Left(sLine, InStr(sLine, "=") - 1)), KeyName, CompareMethod.Text) = 0 Then
-                    lines(n) = KeyName & "=" & Value
-                    System.IO.File.WriteAllLines(FileName, lines)
-                    Exit Sub
-                End If
+                If StrComp(Trim(Left(sLine, InStr(sLine, "=") - 1)), KeyName, CompareMethod.Text) = 0 Then Return n
                 nSectionEnd = n + 1
             End If
         Next
-        If nSectionEnd = -1 Then
-            lines.Add("[" & Section & "]")
-            nSectionEnd = lines.Count
-        End If
-        lines.Insert(nSectionEnd, KeyName & "=" & Value)
-        System.IO.File.WriteAllLines(FileName, lines)
-    End Sub
+        Return -1
+    End Function
 
     ''' <summary>
     ''' Tells whether the settings file is there.
