@@ -1,4 +1,4 @@
-Imports System.Reflection
+﻿Imports System.Reflection
 Imports System.Threading
 Imports AxVAXSIPUSERAGENTOCXLib
 
@@ -11,6 +11,7 @@ Public Module Phone
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private UIThread As Thread
+    Private Stopping As Boolean
 
     <System.Runtime.InteropServices.DllImport("winmm.dll")>
     Private Function LastPlaySound() As IntPtr
@@ -28,6 +29,8 @@ Public Module Phone
             UIThread.SetApartmentState(ApartmentState.STA)
             UIThread.IsBackground = True
             UIThread.Start()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopUI
+            AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopUI
         End If
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEvent(False)
@@ -47,11 +50,30 @@ Public Module Phone
         Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler closer.Tick, AddressOf CloseMessageBoxes
         closer.Start()
-        Do
+        Do Until Stopping
             Dim job As Action = Nothing
             If Work.TryTake(job, 20) Then job()
             Application.DoEvents()
         Loop
+    End Sub
+
+    ''' <summary>
+    ''' Closes every form and ends the UI thread before the runner unloads the tests, so that Mono
+    ''' does not abort the thread in the middle of painting.
+    ''' </summary>
+    Private Sub StopUI(ByVal sender As Object, ByVal e As EventArgs)
+        If Stopping Then Return
+        Work.Add(Sub()
+                     Dim open As New List(Of Form)
+                     For Each f As Form In Application.OpenForms
+                         open.Add(f)
+                     Next
+                     For Each f As Form In open
+                         f.Dispose()
+                     Next
+                     Stopping = True
+                 End Sub)
+        UIThread.Join(10000)
     End Sub
 
     Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
