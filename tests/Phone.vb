@@ -64,11 +64,7 @@ Public Module Phone
     Private Sub StopUI(ByVal sender As Object, ByVal e As EventArgs)
         If Stopping Then Return
         Work.Add(Sub()
-                     Dim open As New List(Of Form)
-                     For Each f As Form In Application.OpenForms
-                         open.Add(f)
-                     Next
-                     For Each f As Form In open
+                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                          f.Dispose()
                      Next
                      Stopping = True
@@ -77,11 +73,7 @@ Public Module Phone
     End Sub
 
     Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
-        Dim open As New List(Of Form)
-        For Each f As Form In Application.OpenForms
-            open.Add(f)
-        Next
-        For Each f As Form In open
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" And f.Tag Is Nothing Then
                 f.Tag = "closed"
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
