@@ -371,9 +371,8 @@ Partial Public Class MainForm
         keyval = "1"
         milTxT.Text = now.ToString("MMddHHmmss")
 
-        ' Eight comma-separated fields with no quoting, so a comma inside any field, such as the
-        ' caller name, shifts the columns after it.
-        s = milTxT.Text & "," & cidlogline1 & "," & calllenLab.Text & "," & Trim(namee) & "," & DateR & "," & Timer & "," & wdir & "," & keyval
+        ' Eight comma-separated fields with no quoting; a comma in the caller name becomes a space.
+        s = milTxT.Text & "," & cidlogline1 & "," & calllenLab.Text & "," & Replace(Trim(namee), ",", " ") & "," & DateR & "," & Timer & "," & wdir & "," & keyval
 
 
         ' The same record is appended to two files, one named by dateTxT and one by dateTxT plus
@@ -431,13 +430,17 @@ Partial Public Class MainForm
         Dim logNamer As String = Trim(filePathTxt.Text) + "\" + mycid + recordNameTxT.Text
         EditSaveFileName1.Text = logNamer
         Dim bSuccess As Boolean = VaxSIPUserAgentOCX.SaveRecordingToWaveFile(nSelectLine, EditSaveFileName.Text)
-        ' The new name carries no folder, so the file stays where EditSaveFileName points, named
-        ' from the caller id, the caller name and recordNameTxT separated by spaces.
-        My.Computer.FileSystem.RenameFile(EditSaveFileName.Text, mycid + " " + CIDNameLab.Text + " " + recordNameTxT.Text)
 
         If bSuccess = False Then
             ErrorMessages()
         Else
+            ' The new name carries no folder, so the file stays where EditSaveFileName points, named
+            ' from the caller id, the caller name and recordNameTxT separated by spaces. When a file
+            ' of that name is already there, the recording keeps its saved name.
+            Try
+                My.Computer.FileSystem.RenameFile(EditSaveFileName.Text, mycid + " " + CIDNameLab.Text + " " + recordNameTxT.Text)
+            Catch ex As System.IO.IOException
+            End Try
             ' Reset only after a successful save; after a failure the recording is left as it was
             ' for another try.
             VaxSIPUserAgentOCX.ResetRecording(nSelectLine)

@@ -76,8 +76,8 @@ Partial Public Class MainForm
                 EditPhoneNo.Text = answer
                 PhoneNumTxT.Text = answer
             Else
-                ' With no display name, answer stays "", so the line slots and log receive an
-                ' empty number and the number boxes keep their old text.
+                ' With no display name, the cleaned number is shown as the name and taken as the
+                ' number.
                 ListIncomingCall.Items.Add("CLI: " & e.userName)
                 CIDNameLab.Text = e.userName
                 If Mid(CIDNameLab.Text, 2, 1) = "#" Then
@@ -86,6 +86,8 @@ Partial Public Class MainForm
                 If Mid(CIDNameLab.Text, 1, 1) = "+" Then
                     CIDNameLab.Text = Mid(CIDNameLab.Text, 3, 50)
                 End If
+                answer = CIDNameLab.Text
+                EditPhoneNo.Text = answer
             End If
         End If
         If (ListIncomingCall.SelectedIndex = -1) And (ListIncomingCall.Items.Count > 0) Then
@@ -172,7 +174,7 @@ call2:
         what = "2"
         milTxT.Text = q.ToString("MMddHHmmss")
         ' Columns: milTxT, number, 0, name, date, time, direction "M", then "2".
-        Dim varCalllog = milTxT.Text & "," & cidLogNum2.Text & ",0," & Trim(namee) & "," & formatteddate & "," & formattedtime & "," & wdir & "," & what
+        Dim varCalllog = milTxT.Text & "," & cidLogNum2.Text & ",0," & Replace(Trim(namee), ",", " ") & "," & formatteddate & "," & formattedtime & "," & wdir & "," & what
 
         ' The same row is appended to two files, one named from dateTxT and one from dateTxT plus
         ' dayTxT. Append mode creates either file when it is missing.
@@ -687,9 +689,8 @@ call3:
         For i As Integer = 0 To ListChatContact.Items.Count - 1
             sItem = ListChatContact.Items(i)
             sItem = sItem.ToUpper
-            ' Case-insensitive substring match, so items already carrying a "[status]" suffix
-            ' still match.
-            If sItem.IndexOf(e.userName.ToUpper) <> -1 Then
+            ' Case-insensitive match of the name without the " [status]" suffix the item may carry.
+            If Split(sItem, " [")(0) = e.userName.ToUpper Then
                 ListChatContact.Items(i) = e.userName & " [" & GetStatusText(e.statusId) & "]"
             End If
         Next

@@ -112,8 +112,8 @@ Partial Public Class MainForm
                 Exit Sub
             End If
 
-            ' Convert.ToInt32 throws on empty or non-numeric text, and there is no handler here.
-            m_nTotalLine = Convert.ToInt32(EditTotalLine.Text)
+            ' Val gives 0 for empty or non-numeric text, which the check below refuses.
+            m_nTotalLine = Val(EditTotalLine.Text)
 
             ' At least one line is needed, because the arrays below are sized to m_nTotalLine - 1.
             If m_nTotalLine <= 0 Then
@@ -211,8 +211,8 @@ Partial Public Class MainForm
             CheckForwardCall.Checked = False
             EditForwardCallPhoneNo.Text = ""
             ComboConsultLineA.SelectedIndex = 0
-            ' Index 1 exists only when there are at least two lines.
-            ComboConsultLineB.SelectedIndex = 1
+            ' Line 2 when there are at least two lines, else line 1.
+            ComboConsultLineB.SelectedIndex = Math.Min(1, m_nTotalLine - 1)
             m_bPlayDialTone = CheckPlayDialTone.Checked
             BtnOnline.Text = "Online"
             BtnOnline.BackColor = Color.LightGray
@@ -515,6 +515,12 @@ Partial Public Class MainForm
         Dim bSuccess As Boolean = VaxSIPUserAgentOCX.AcceptCall(nLine, sCallId, ComboAudioIn.SelectedIndex - 1, ComboAudioOut.SelectedIndex - 1)
 
         StopTone()
+
+        ' When the accept fails, the call stays listed and no line is taken.
+        If bSuccess = False Then
+            ErrorMessages()
+            Exit Sub
+        End If
 
         ' After the accepted call is removed, the first remaining call is selected so the next
         ' accept has a target.

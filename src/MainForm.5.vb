@@ -56,8 +56,8 @@ Partial Public Class MainForm
         Dim Trans As String
         milTxT.Text = DateAndTime.ToString("MMddHHmmss")
         ' Record order: milTxT, number, duration, name, MM/dd/yy, hh:mm tt, direction, line.
-        ' Fields are not quoted, so a comma in any value shifts the columns after it.
-        Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Trim(namee) & "," & shortDate & "," & shortTime & "," & wdir & "," & i
+        ' Fields are not quoted, so a comma in the name becomes a space.
+        Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & i
         Dim CallFile As String
 
         ' The record is appended to a monthly file and a daily file. With dateTxT "03" and dayTxT
@@ -204,7 +204,7 @@ Partial Public Class MainForm
         i = "1"
         Dim Trans As String
         milTxT.Text = DateAndTime.ToString("MMddHHmmss")
-        Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Trim(namee) & "," & shortDate & "," & shortTime & "," & wdir & "," & i
+        Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & i
         Dim CallFile As String
 
         CallFile = "C:\SpPhone\logs\" & dateTxT.Text & "calllog.csv"
@@ -605,7 +605,7 @@ Partial Public Class MainForm
 
         Dim Trans As String
         milTxT.Text = DateAndTime.ToString("MMddHHmmss")
-        Trans = milTxT.Text & "," & callstate & "," & calllenLab.Text & "," & Trim(namee) & "," & shortDate & "," & shortTime & "," & wdir & "," & i
+        Trans = milTxT.Text & "," & callstate & "," & Cduration & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & i
         Dim CallFile As String
 
         CallFile = "C:\SpPhone\logs\" & dateTxT.Text & "calllog.csv"
@@ -699,6 +699,7 @@ Partial Public Class MainForm
         ' Only the first 10 characters of the caller ID are matched.
         cidFix1 = Mid(CIDNameLab.Text, 1, 10)
 
+        If Not My.Computer.FileSystem.FileExists("C:\SpPhone\phonebooks\phonebook1.csv") Then Exit Sub
         'Comma-delimited input stream
         Using parser5 As New Microsoft.VisualBasic.FileIO.TextFieldParser("C:\SpPhone\phonebooks\phonebook1.csv")
             ' Specify the type of delimiter used in this case Comma.
@@ -714,8 +715,7 @@ Partial Public Class MainForm
                     Dim users As String
                     Dim urlAddress As String
                     ' Column 10 holds the number and column 12 holds the displayed name. A row
-                    ' with fewer than 12 fields throws an error that the Catch below does not
-                    ' handle.
+                    ' with fewer than 12 fields is skipped by the Catch below.
                     users = fields5(9)
                     urlAddress = fields5(11)
                     'comparing to the cell values
@@ -727,6 +727,7 @@ Partial Public Class MainForm
                     Else
                     End If
                 Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
+                Catch ex As IndexOutOfRangeException
                 End Try
             End While
         End Using

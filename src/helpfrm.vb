@@ -106,9 +106,13 @@ Public Class helpfrm
 
     Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         On Error Resume Next
-        ' Errors such as a missing updater executable are ignored, and both forms are still
-        ' disposed.
+        ' When the updater cannot be started, such as when it is missing, the error is shown and
+        ' both forms stay open.
         Process.Start("C:\SpPhone\apps\SpPhoneupdate.exe")
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+            Exit Sub
+        End If
         Dispose()
         ' The main form is disposed too, after the updater has been started.
         MainForm.Dispose()

@@ -79,7 +79,7 @@ Public Class SendEmailfrm
                 smtp.UseDefaultCredentials = False
                 smtp.Credentials = New Net.NetworkCredential(smtpUserName, smtpPassword)
                 smtp.Port = Trim(portTxT.Text)
-                smtp.EnableSsl = SSlCombo.Text
+                smtp.EnableSsl = UCase(Trim(SSlCombo.Text)) = "TRUE" Or UCase(Trim(SSlCombo.Text)) = "YES"
                 smtp.Host = Trim(SmtpTxT.Text)
 
                 Dim mail As New System.Net.Mail.MailMessage()
@@ -91,6 +91,7 @@ Public Class SendEmailfrm
 
                 smtp.Send(mail)
                 MsgBox("Sent Successfully.", vbInformation)
+                SendEmailNow.Enabled = True
 
                 wdir = "E"
                 If smsTxT.Text > "" Then
@@ -106,6 +107,8 @@ Public Class SendEmailfrm
         End If
     End Sub
     Sub SaveLog()
+        ' The mail is already sent, so a log that cannot be written does not report a send error.
+        On Error Resume Next
         Dim odt1 As Date = Now, odt2 As Date = Now
         Dim timerequired As Integer = DateDiff(DateInterval.Second, odt1, odt2)
         Dim format As String = "hh:mm tt"
@@ -144,7 +147,7 @@ Public Class SendEmailfrm
         namee = txtSubject.Text
         phonee = txtTo.Text
 
-        recpost = miltimee & "," & Trim(phonee) & "," & timeline & "," & Trim(namee) & "," & datee & "," & timee & "," & wdir & "," & faxstyle
+        recpost = miltimee & "," & Trim(phonee) & "," & timeline & "," & Replace(Trim(namee), ",", " ") & "," & datee & "," & timee & "," & wdir & "," & faxstyle
         file_name = "C:\SpPhone\logs\" + logname + "calllog.csv"
         Dim mysStream As New StreamWriter(file_name, True)
         mysStream.WriteLine(recpost)
@@ -165,7 +168,8 @@ Public Class SendEmailfrm
         file = "C:\SpPhone\bin\emailSettings.ini"
         WriteINI("System", "txtFrom", Trim(txtFrom.Text), file)
         WriteINI("System", "Smtp", Trim(SmtpTxT.Text), file)
-        WriteINI("System", "password", Trim(txtPwd.Text), file)
+        ' The password is kept encrypted for the Windows user (DPAPI), not in plain text.
+        WriteINI("System", "password", Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(Trim(txtPwd.Text)), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser)), file)
         WriteINI("System", "port", Trim(portTxT.Text), file)
         WriteINI("System", "SSL", Trim(SSlCombo.Text), file)
         WriteINI("System", "username", Trim(UserNameTxT.Text), file)
@@ -179,6 +183,8 @@ Public Class SendEmailfrm
         txtFrom.Text = ReadINI("System", "txtFrom", file)
         SmtpTxT.Text = ReadINI("System", "smtp", file)
         txtPwd.Text = ReadINI("System", "password", file)
+        ' A password saved in plain text before does not decrypt and is kept as it is.
+        txtPwd.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(txtPwd.Text), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
         portTxT.Text = ReadINI("System", "port", file)
         SSlCombo.Text = ReadINI("System", "SSL", file)
         UserNameTxT.Text = ReadINI("System", "username", file)

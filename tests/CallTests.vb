@@ -110,6 +110,13 @@ Public Class CallTests
                  Assert.Equal("", Ringing())
                  Assert.Equal("Line-1 : CONNECTING", main.ListLines.Items(0))
                  Assert.Empty(main.ListIncomingCall.Items)
+
+                 main.VaxSIPUserAgentOCX.RaiseIncomingCall("call-2", "", "+12125550144")
+                 Assert.Equal("2125550144_2125550144", File.ReadAllText("C:\SpPhone\bin\caller.txt").Trim())
+                 main.BtnOnline.PerformClick()
+                 main.Button5.PerformClick()
+                 Assert.Equal({"You are not Online, please click the 'Online' button first."}, Messages.ToArray())
+                 Assert.Single(main.ListIncomingCall.Items)
              End Sub)
     End Sub
 
@@ -163,9 +170,11 @@ Public Class CallTests
     <Fact>
     Public Sub CidLookupFindsTheNameInThePhonebookAndAccepts()
         OnUI(Sub()
-                 Dim main = Online(New Dictionary(Of String, String) From {{"C:\SpPhone\phonebooks\phonebook1.csv",
-                     "a,b,c,d,e,f,g,h,i,2125550111,k,Al Bee" & vbCrLf & "a,b,c,d,e,f,g,h,i,2125550123,k,Jane Doe" & vbCrLf}})
+                 Dim main = Online()
                  main.VaxSIPUserAgentOCX.RaiseIncomingCall("call-6", "", "2125550123")
+                 main.Button3.PerformClick()
+                 Assert.DoesNotContain("AcceptCall call-6 0", Told(main))
+                 File.WriteAllText("C:\SpPhone\phonebooks\phonebook1.csv", "a,b,c,d,e,f,g,h,i,2125550111,k,Al Bee" & vbCrLf & "a,b" & vbCrLf & "a,b,c,d,e,f,g,h,i,2125550123,k,Jane Doe" & vbCrLf)
                  main.Button3.PerformClick()
                  Assert.Equal("Jane Doe", main.CidnameTxT.Text)
                  Assert.Contains("AcceptCall call-6 0", Told(main))

@@ -17,6 +17,7 @@ Public Class EmailTests
                  email.txtTo.Text = "jane@tasphone.test"
                  email.txtSubject.Text = "Your call"
                  email.txtBody.Text = "Please call back."
+                 email.SSlCombo.Text = "NO"
                  email.SendEmailNow.PerformClick()
                  Assert.Equal({"Sent Successfully."}, Messages.ToArray())
                  Assert.Equal({"MAIL FROM:<desk@tasphone.test>", "RCPT TO:<jane@tasphone.test>"}, server.Envelope.ToArray())
@@ -53,9 +54,16 @@ Public Class EmailTests
                  Dim email = EmailWindow(2525)
                  Assert.Equal("Enter your first subject on this line.", File.ReadAllText("C:\SpPhone\bin\emailsubject.txt").Trim())
                  Assert.Equal("2525", email.portTxT.Text)
+                 TasPhone.WriteINI("System", "password", "plain", "C:\SpPhone\bin\emailSettings.ini")
+                 email.Dispose()
+                 email = TasPhone.My.MyProject.Forms.SendEmailfrm
+                 email.Show()
+                 Assert.Equal("plain", email.txtPwd.Text)
                  email.UserNameTxT.Text = "desk"
                  email.SSlCombo.Text = "True"
+                 email.txtPwd.Text = "secret"
                  email.Button2.PerformClick()
+                 Assert.DoesNotContain("secret", File.ReadAllText("C:\SpPhone\bin\emailSettings.ini"))
                  email.SubjectTxT.Text = "Your call" & vbCrLf & "Your order"
                  email.SubjectCmd.PerformClick()
                  Assert.Equal({"Your call", "Your order"}, email.txtSubject.Items.Cast(Of String).ToArray())
@@ -64,6 +72,7 @@ Public Class EmailTests
                  email.Show()
                  Assert.Equal("desk", email.UserNameTxT.Text)
                  Assert.Equal("True", email.SSlCombo.Text)
+                 Assert.Equal("secret", email.txtPwd.Text)
                  Assert.Equal("127.0.0.1", email.SmtpTxT.Text)
              End Sub)
     End Sub
@@ -99,7 +108,8 @@ Public Class EmailTests
                  Next
                  main.HelpToolStripMenuItem.PerformClick()
                  forms.helpfrm.Button2.PerformClick()
-                 Assert.True(main.IsDisposed)
+                 Assert.Single(Messages)
+                 Assert.False(main.IsDisposed)
              End Sub)
     End Sub
 End Class

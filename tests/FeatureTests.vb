@@ -22,6 +22,25 @@ Public Class FeatureTests
                  Assert.Equal("", TasPhone.My.MyProject.Forms.recordnamefrm.recordnameTxT.Text)
                  main.BtnResetRecordingBuffer.PerformClick()
                  Assert.Equal("ResetRecording 0", Told(main).Last())
+
+                 Pump(1100)
+                 main.EditPhoneNo.Text = "2125550123"
+                 main.BtnDial.PerformClick()
+                 main.CheckStartRecording.Checked = True
+                 name = main.recordNameTxT.Text
+                 File.WriteAllText("  " & name, "older")
+                 main.BtnHangUp.PerformClick()
+                 Assert.Equal("older", File.ReadAllText("  " & name))
+                 Assert.True(File.Exists("C:\SpPhone\messages\" & name))
+                 Assert.Equal("", main.EditSaveFileName.Text)
+
+                 Pump(1100)
+                 main.EditPhoneNo.Text = "2125550123"
+                 main.BtnDial.PerformClick()
+                 main.filePathTxt.Text = "missing/folder"
+                 main.CheckStartRecording.Checked = True
+                 main.BtnHangUp.PerformClick()
+                 Assert.Equal({"Fail to write wave file."}, Messages.ToArray())
              End Sub)
     End Sub
 
@@ -115,8 +134,11 @@ Public Class FeatureTests
                  main.EditChatContact.Text = "alice"
                  main.BtnAddChatContact.PerformClick()
                  Assert.Equal("alice", main.ListChatContact.Items(0))
+                 main.EditChatContact.Text = "ali"
+                 main.BtnAddChatContact.PerformClick()
                  sip.RaiseChatContactStatus("alice", 2)
-                 Assert.Equal("alice [Away]", main.ListChatContact.Items(0))
+                 sip.RaiseChatContactStatus("ali", 1)
+                 Assert.Equal({"alice [Away]", "ali [Offline]"}, main.ListChatContact.Items.Cast(Of String).ToArray())
                  main.ComboMyChatStatus.SelectedIndex = 3
                  Assert.Contains("ChatSetMyStatus 3", Told(main))
 
@@ -137,7 +159,7 @@ Public Class FeatureTests
 
                  main.ListChatContact.SelectedIndex = 0
                  main.BtnRemoveChatContact.PerformClick()
-                 Assert.Empty(main.ListChatContact.Items)
+                 Assert.Equal({"ali [Offline]"}, main.ListChatContact.Items.Cast(Of String).ToArray())
                  Assert.Empty(Messages)
              End Sub)
     End Sub

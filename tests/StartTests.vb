@@ -78,13 +78,24 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub EmptyAccountCannotGoOnline()
+    Public Sub EmptyAccountOrLineCountCannotGoOnline()
         OnUI(Sub()
                  Dim main = Start()
                  main.VaxSIPUserAgentOCX.PassLicenceCheckForTest()
                  main.BtnOnline.PerformClick()
                  Assert.Equal({"Please enter your customer number."}, Messages.ToArray())
                  Assert.Equal("Offline", main.BtnOnline.Text)
+                 main.EditAccountUserName.Text = "2125550100"
+                 main.EditAccountDomain.Text = "sip.localhost"
+                 main.EditTotalLine.Text = ""
+                 main.BtnOnline.PerformClick()
+                 Assert.Equal("Total number of lines must be greater than 0.", Messages.Last())
+                 Assert.Equal("Offline", main.BtnOnline.Text)
+                 main.EditTotalLine.Text = "1"
+                 main.BtnOnline.PerformClick()
+                 Assert.Equal("Online", main.BtnOnline.Text)
+                 Assert.Equal({"Line-1"}, main.ComboConsultLineB.Items.Cast(Of String).ToArray())
+                 Assert.Equal(2, Messages.Count)
              End Sub)
     End Sub
 
