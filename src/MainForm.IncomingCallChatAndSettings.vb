@@ -346,14 +346,14 @@ call2:
             ' Single-line mode: Ring1 wins over Ring2. With neither checked, the default tone at
             ' call2 plays.
             If Ring1CheckBox.Checked = True Then
-                PlaySound("ring1.wav", 0, 131083)
+                PlaySound("ring1.wav", 0, SND_FILENAME Or SND_ASYNC Or SND_LOOP Or SND_NODEFAULT)
             End If
             If Ring1CheckBox.Checked = True Then
 
                 Exit Sub
             End If
             If Ring2CheckBox.Checked = True Then
-                PlaySound("ring2.wav", 0, 131083)
+                PlaySound("ring2.wav", 0, SND_FILENAME Or SND_ASYNC Or SND_LOOP Or SND_NODEFAULT)
             End If
             If Ring2CheckBox.Checked = True Then
 
@@ -368,7 +368,7 @@ call2:
 
         End If
         If cidLine1.Text = "Line-1 : BUSY" Then
-            PlaySound("ring2.wav", 0, 131083)
+            PlaySound("ring2.wav", 0, SND_FILENAME Or SND_ASYNC Or SND_LOOP Or SND_NODEFAULT)
         End If
 
         Exit Sub
@@ -380,10 +380,10 @@ call2:
             GoTo call3
         End If
 
-        PlaySound("ring.wav", 0, 131083)
+        PlaySound("ring.wav", 0, SND_FILENAME Or SND_ASYNC Or SND_LOOP Or SND_NODEFAULT)
         Exit Sub
 call3:
-        PlaySound("ring3.wav", 0, 131083)
+        PlaySound("ring3.wav", 0, SND_FILENAME Or SND_ASYNC Or SND_LOOP Or SND_NODEFAULT)
         Exit Sub
 
     End Sub
