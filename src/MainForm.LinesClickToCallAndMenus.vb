@@ -223,7 +223,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub Label8_DoubleClick(sender As System.Object, e As System.EventArgs) Handles showsipLab.DoubleClick
+    Private Sub showsipLab_DoubleClick(sender As System.Object, e As System.EventArgs) Handles showsipLab.DoubleClick
 
         cusNumber.Enabled = True
 

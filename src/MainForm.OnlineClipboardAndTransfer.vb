@@ -382,7 +382,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub timelab_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timetick.Tick
+    Private Sub timetick_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timetick.Tick
         Dim times As String
 
         times = Now()

@@ -16,7 +16,7 @@ Public Class SendEmailfrm
     Dim wdir As String
     Dim timeline As String
 
-    Private Sub SendEmail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SendEmailfrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadIniData()
 
         If My.Computer.FileSystem.FileExists("C:\SpPhone\bin\emailsubject.txt") Then
