@@ -51,13 +51,13 @@ Partial Public Class MainForm
         End If
 
         ' The last CSV field is the line number, 1 or 2.
-        i = "2"
+        logLine = "2"
 
         Dim Trans As String
         milTxT.Text = DateAndTime.ToString("MMddHHmmss")
         ' Record order: milTxT, number, duration, name, MM/dd/yy, hh:mm tt, direction, line.
         ' Fields are not quoted, so a comma in the name becomes a space.
-        Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & i
+        Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & logLine
         Dim CallFile As String
 
         ' The record is appended to a monthly file and a daily file. With dateTxT "03" and dayTxT
@@ -201,10 +201,10 @@ Partial Public Class MainForm
             namee = "NA"
         End If
 
-        i = "1"
+        logLine = "1"
         Dim Trans As String
         milTxT.Text = DateAndTime.ToString("MMddHHmmss")
-        Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & i
+        Trans = milTxT.Text & "," & cnumber & "," & calllenLab1.Text & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & logLine
         Dim CallFile As String
 
         CallFile = "C:\SpPhone\logs\" & dateTxT.Text & "calllog.csv"
@@ -396,8 +396,6 @@ Partial Public Class MainForm
 
             Dim filterst1 As String
             filterst1 = dialtext
-            ' This local Integer hides the form-level String i inside this method, so the loop
-            ' does not change the line number written to the logs.
             Dim i As Integer
             Dim zz As Integer
             zz = Len(filterst1)
@@ -600,12 +598,12 @@ Partial Public Class MainForm
             namee = "NA"
         End If
 
-        i = "1"
+        logLine = "1"
 
 
         Dim Trans As String
         milTxT.Text = DateAndTime.ToString("MMddHHmmss")
-        Trans = milTxT.Text & "," & callstate & "," & Cduration & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & i
+        Trans = milTxT.Text & "," & callstate & "," & Cduration & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & logLine
         Dim CallFile As String
 
         CallFile = "C:\SpPhone\logs\" & dateTxT.Text & "calllog.csv"

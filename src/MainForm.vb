@@ -62,10 +62,8 @@ Partial Public Class MainForm
     Private m_arrayListenRightSpk() As Boolean       'Sets if user can listen from right channel of the Speaker device
     Private namee As String
     Private calleridring As String = ""
-    Private ringpath As String
     Private wdir As String
-    Private i As String
-    Private wpam As Integer
+    Private logLine As String
     Private wide As Integer
 
 #End Region
