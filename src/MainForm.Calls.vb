@@ -176,7 +176,7 @@ Partial Public Class MainForm
             Dim result As String = ""
             For i = 1 To intLen
                 ch = Mid(str1, i, 1)
-                b = Val(Asc(ch))
+                b = Asc(ch)
                 ' Asc(0) and Asc(9) convert the numbers to "0" and "9", so only the characters 0
                 ' to 9 are kept, e.g. "(555) 123-4567" becomes "5551234567".
                 If (b < Asc(0)) Or (b > Asc(9)) Then ch = ""
@@ -345,13 +345,9 @@ Partial Public Class MainForm
         ' time reads like "03:07 PM".
         Dim myFormat2 As String = "hh:mm tt"
         Dim myFormat1 As String = "MM/dd/yy"
-        Dim Time As String = now.ToString(myFormat2)
-        ' Visual Basic names are case-insensitive, so Dater here is the local DateR declared
-        ' above, not a separate variable.
-        Dater = now.ToString(myFormat1)
-        DateR = Dater
+        DateR = now.ToString(myFormat1)
 
-        Timer = Time
+        Timer = now.ToString(myFormat2)
         ' Stays "NO CID" when no line is selected or the selected line is above the second.
         Dim cidlogline1 As String = "NO CID"
         If nSelectedLine = 0 Then

@@ -210,7 +210,7 @@ call2:
         For Each proc As Process In procList
             ' Process Names do not include the ".exe" extension. Therefore,
             ' "Notepad.exe" would be found by looking for the String "Notepad" in the list.
-            If proc.ProcessName.[ToString]().Equals(processName) Then
+            If proc.ProcessName.Equals(processName) Then
                 foundCount = foundCount + 1
             End If
         Next

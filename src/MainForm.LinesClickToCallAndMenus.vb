@@ -407,7 +407,7 @@ Partial Public Class MainForm
             ' "5551234567".
             For i = 1 To zz
                 cidFix = Mid(filterst1, i, 1)
-                vasAsc = CInt(Val(Asc(cidFix)))
+                vasAsc = Asc(cidFix)
                 If vasAsc < 48 Or vasAsc > 57 Then cidFix = ""
                 filterst = filterst & cidFix
             Next

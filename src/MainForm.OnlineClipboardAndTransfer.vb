@@ -62,26 +62,22 @@ Partial Public Class MainForm
             ' 17 characters and is ignored under the default limit of 15. A non-numeric limit
             ' gives Val 0, so any non-empty clipboard is ignored.
             If Len(k) > Val(byteTxT.Text) Then Exit Sub
-            Dim l As Long 'the ascii value
             Dim i As Integer 'counter
             Dim r As Integer 'count lenght of string
             Dim c As Integer
             Dim f As String
             Dim enc As String 'the resulting string
-            Dim myString As String = k
-            r = Len(myString)
+            r = Len(k)
             f = ""
             enc = ""
             ' Keeps only characters with codes 48 to 57, the digits 0-9. "(555) 123-4567" becomes
             ' "5551234567", which has ten digits and is dialed at once.
             For i = 1 To r
                 f = Mid(k, i, 1)
-                l = Asc(f)
-                c = Val(l)
+                c = Asc(f)
                 If c < 48 Or c > 57 Then f = ""
                 enc = enc & f
             Next i
-            k = enc
             EditPhoneNo.Text = enc
             PhoneNumTxT.Text = enc
             ' Fewer than ten digits fills the fields without dialing.
@@ -357,25 +353,21 @@ Partial Public Class MainForm
 
         RedialClick.Enabled = False
 
-        Dim l As Long 'the ascii value
         Dim i As Integer 'counter
         Dim r1 As Integer 'count lenght of string
         Dim c As Integer
         Dim f As String
         Dim enc As String 'the resulting string
-        Dim myString As String = strLine
-        r1 = Len(myString)
+        r1 = Len(strLine)
         f = ""
         enc = ""
         ' Same digit-only filter as the clipboard path, but with no length limit.
         For i = 1 To r1
             f = Mid(strLine, i, 1)
-            l = Asc(f)
-            c = Val(l)
+            c = Asc(f)
             If c < 48 Or c > 57 Then f = ""
             enc = enc & f
         Next i
-        strLine = enc
         EditPhoneNo.Text = enc
         PhoneNumTxT.Text = enc
         If Len(EditPhoneNo.Text) >= 10 Then BtnDial.PerformClick()
@@ -393,7 +385,6 @@ Partial Public Class MainForm
         calllenLab1.Text = Val(calllenLab1.Text) + 1
 
         Dim c As String
-        Dim secs As String
         Dim mins As String
         Dim hours As String
         ' The counter goes up by one per tick and is split into parts. For example, 3725 gives
@@ -567,18 +558,16 @@ Partial Public Class MainForm
         Dim i, r5 As Integer
         Dim x As String
         Dim enc As String
-        Dim myString As String = sPhoneNumber
-        r5 = Len(myString)
+        r5 = Len(sPhoneNumber)
         x = ""
         enc = ""
-        Dim l, c As Integer
+        Dim c As Integer
         ' Same digit-only filter, so spaces and dashes in a listed transfer entry are dropped
         ' before dialing.
         For i = 1 To r5
-            x = Mid(myString, i, 1)
+            x = Mid(sPhoneNumber, i, 1)
 
-            l = Asc(x)
-            c = Val(l)
+            c = Asc(x)
 
             If c < 48 Or c > 57 Then x = ""
             enc = enc & x

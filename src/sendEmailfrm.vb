@@ -109,8 +109,6 @@ Public Class SendEmailfrm
     Sub SaveLog()
         ' The mail is already sent, so a log that cannot be written does not report a send error.
         On Error Resume Next
-        Dim odt1 As Date = Now, odt2 As Date = Now
-        Dim timerequired As Integer = DateDiff(DateInterval.Second, odt1, odt2)
         Dim format As String = "hh:mm tt"
         Dim sdate As String = "MM/dd/yy"
         Dim mm As String = "MM"
@@ -376,8 +374,7 @@ Public Class SendEmailfrm
 
     Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.Click
         Dim url As String = "https://myaccount.google.com/u/0/lesssecureapps?hl=en"
-        Dim s As String = url
-        Process.Start(s)
+        Process.Start(url)
         contactsFrm.Hide()
         Me.Hide()
     End Sub
