@@ -65,7 +65,6 @@ Partial Public Class MainForm
                     ' calleridring feeds StartTone, which picks ring3.wav when the name holds a
                     ' "^" at index 2 or later.
                     namee = CIDNameLab.Text
-                    calleridring = ""
                     calleridring = namee
 
                 End If
@@ -260,9 +259,7 @@ call2:
         wide = 324
         Me.Width = wide
 
-        Dim ver As String
-        ver = "TasPhone           v2.0.46"
-        Me.Text = ver
+        Me.Text = "TasPhone           v2.0.46"
 
     End Sub
 
@@ -320,14 +317,9 @@ call2:
     '
     Private Sub StartTone()
         Dim nPos As Integer
-        Dim s As String
-        Dim t As String
-
-        s = calleridring
-        t = "^"
 
 
-        nPos = s.IndexOf(t)
+        nPos = calleridring.IndexOf("^")
 
 
         If multiCallChk.Checked = True Then
@@ -873,10 +865,6 @@ call3:
         Dim fileName As String = "C:\SpPhone\bin\sphonesys.ini"
         ' A failed write is skipped and the remaining keys are still written.
         On Error Resume Next
-        Dim mystring As String
-        Dim mychar As String
-        Dim mystring2 As String
-        Dim length, counter, asciistring As Integer
         Dim whatCall As String = "0"
         ' recordall is stored as 1 or 0.
         If RecordAllCalls.Checked = True Then
@@ -912,17 +900,6 @@ call3:
             If telCheck.Checked = True Then
                 clickcalltimer.Enabled = True
             End If
-            mystring2 = EditAccountDisplayName.Text
-            length = Len(mystring2)
-            mystring = ""
-            mychar = ""
-
-            For counter = 1 To length
-                mystring = Mid(mystring2, counter, 1)
-                asciistring = Val(Asc(mystring))
-                mychar = mychar & mystring
-            Next counter
-            EditAccountDisplayName.Text = mychar
 
         WriteINI("System", "Displayname", EditAccountDisplayName.Text, fileName)
 

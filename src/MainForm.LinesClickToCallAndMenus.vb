@@ -368,9 +368,7 @@ Partial Public Class MainForm
         ' is deleted whatever it held, so each request is handled once.
         Dim ReadFromFile As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader("C:\SpPhone\clicktocall\callnumber.txt")
 
-        Dim line As String
-        line = ReadFromFile.ReadLine
-        dialtext = line
+        dialtext = ReadFromFile.ReadLine
         ReadFromFile.Close()
 
         'delete file
@@ -394,11 +392,9 @@ Partial Public Class MainForm
                 Exit Sub
             End If
 
-            Dim filterst1 As String
-            filterst1 = dialtext
             Dim i As Integer
             Dim zz As Integer
-            zz = Len(filterst1)
+            zz = Len(dialtext)
             cidFix = ""
             filterst = ""
 
@@ -406,21 +402,18 @@ Partial Public Class MainForm
             ' Only ASCII 48–57 (the digits 0–9) are kept. For example, "(555) 123-4567" becomes
             ' "5551234567".
             For i = 1 To zz
-                cidFix = Mid(filterst1, i, 1)
+                cidFix = Mid(dialtext, i, 1)
                 vasAsc = Asc(cidFix)
                 If vasAsc < 48 Or vasAsc > 57 Then cidFix = ""
                 filterst = filterst & cidFix
             Next
 
 
-            Dim tester As String
-
-            tester = filterst
             ' A leading 1 is dropped and at most 10 digits are kept after it. "1-555-123-4567"
             ' gives "15551234567", then "5551234567". A 12-digit string starting with 1 is also
             ' cut to 10 digits and dialed.
-            If Mid(tester, 1, 1) = "1" Then
-                filterst = Mid(tester, 2, 10)
+            If Mid(filterst, 1, 1) = "1" Then
+                filterst = Mid(filterst, 2, 10)
             End If
 
             EditPhoneNo.Text = filterst

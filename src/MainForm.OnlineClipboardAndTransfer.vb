@@ -4,26 +4,7 @@ Imports System.IO
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' The name is copied character by character before the settings are saved.
-    ''' </summary>
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim k As String
-        Dim l As Integer 'the ascii value
-        Dim i As Integer 'counter
-        Dim r As Integer 'count lenght of string
-        Dim f As String
-        Dim enc As String 'the resulting string
-        k = EditAccountDisplayName.Text
-        r = Len(k)
-        f = ""
-        enc = ""
-        For i = 1 To r
-            f = Mid(k, i, 1)
-            l = Val(Asc(f))
-            enc = enc & f
-        Next i
-        EditAccountDisplayName.Text = enc
         ' Writes all settings to the ini, then returns the form to its normal width.
         SaveIniData()
         MsgBox("Your Changes Have been Saved.")

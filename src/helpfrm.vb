@@ -15,7 +15,6 @@ Public Class helpfrm
 
     Private Sub TutorialsCmd_Click(sender As System.Object, e As System.EventArgs)
         Dim tutorialWeb As String
-        Dim openWeb As String = ""
         tutorialWeb = ""
         If Mid(MainForm.cusNumber.Text, 1, 1) = "L" Then
             tutorialWeb = "http://www.support-portal.example/leadmaster-voice-tutorials"
@@ -27,8 +26,7 @@ Public Class helpfrm
             tutorialWeb = "http://www.support-portal.example/cricket-tutorials"
         End If
 
-        openWeb = tutorialWeb
-        Process.Start(openWeb)
+        Process.Start(tutorialWeb)
         Dispose()
     End Sub
 
