@@ -525,10 +525,10 @@ Partial Public Class MainForm
         ' gives the call id of the selected entry.
         Dim callId As String = ListIncomingCallIds.Items(index)
 
-        Dim Disconnect As Boolean = VaxSIPUserAgentOCX.RejectCall(callId)
+        Dim success As Boolean = VaxSIPUserAgentOCX.RejectCall(callId)
 
         ' When the reject fails, nothing is logged.
-        If Disconnect = False Then
+        If success = False Then
             ErrorMessages()
             Exit Sub
         End If
@@ -536,17 +536,17 @@ Partial Public Class MainForm
         StopTone()
 
 
-        Dim callstate As String
-        callstate = "NO CID"
+        Dim cnumber As String
+        cnumber = "NO CID"
         ' The logged number is picked by the selected index before RemoveCallIdFromList runs,
         ' because removing the call can change the selection.
         If ListIncomingCall.SelectedIndex = 0 Then
-            callstate = cidLogNum1.Text
+            cnumber = cidLogNum1.Text
 
         End If
 
         If ListIncomingCall.SelectedIndex = 1 Then
-            callstate = cidLogNum2.Text
+            cnumber = cidLogNum2.Text
 
         End If
 
@@ -596,7 +596,7 @@ Partial Public Class MainForm
 
         Dim Trans As String
         milTxT.Text = DateAndTime.ToString("MMddHHmmss")
-        Trans = milTxT.Text & "," & callstate & "," & Cduration & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & logLine
+        Trans = milTxT.Text & "," & cnumber & "," & Cduration & "," & Replace(Trim(namee), ",", " ") & "," & shortDate & "," & shortTime & "," & wdir & "," & logLine
         Dim CallFile As String
 
         CallFile = "C:\SpPhone\logs\" & dateTxT.Text & "calllog.csv"
@@ -692,27 +692,27 @@ Partial Public Class MainForm
 
         If Not My.Computer.FileSystem.FileExists("C:\SpPhone\phonebooks\phonebook1.csv") Then Exit Sub
         'Comma-delimited input stream
-        Using parser5 As New Microsoft.VisualBasic.FileIO.TextFieldParser("C:\SpPhone\phonebooks\phonebook1.csv")
+        Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser("C:\SpPhone\phonebooks\phonebook1.csv")
             ' Specify the type of delimiter used in this case Comma.
-            parser5.TextFieldType = FileIO.FieldType.Delimited
-            parser5.SetDelimiters(",")
+            parser.TextFieldType = FileIO.FieldType.Delimited
+            parser.SetDelimiters(",")
             ' Parse the Stream
-            While Not parser5.EndOfData
-                Dim fields5() As String
+            While Not parser.EndOfData
+                Dim fields() As String
                 'we can use a try catch block to find a malformed line in the csv file
                 Try
                     ' Retrieve array containing all of the fields in .
-                    fields5 = parser5.ReadFields()
-                    Dim users As String
-                    Dim urlAddress As String
+                    fields = parser.ReadFields()
+                    Dim phoneNumber As String
+                    Dim contactName As String
                     ' Column 10 holds the number and column 12 holds the displayed name. A row
                     ' with fewer than 12 fields is skipped by the Catch below.
-                    users = fields5(9)
-                    urlAddress = fields5(11)
+                    phoneNumber = fields(9)
+                    contactName = fields(11)
                     'comparing to the cell values
 
-                    If users = cidFix1 Then
-                        CidnameTxT.Text = (urlAddress)
+                    If phoneNumber = cidFix1 Then
+                        CidnameTxT.Text = contactName
                         CidnameTxT.Visible = True
                         Button5.PerformClick()
                     Else
