@@ -1,6 +1,5 @@
 Imports System.Runtime.InteropServices
 Imports System.IO
-Imports System.IO.StreamReader
 
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,3 @@
-Imports System.IO.FileStream
-Imports System.IO.IOException
 Imports System.IO
 Imports System
 Imports System.Threading
