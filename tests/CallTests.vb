@@ -1,14 +1,6 @@
 ''' <summary>Jobs 4 to 13, 29 and 30: calls, line states, ringing, status line and call records.</summary>
 Public Class CallTests
 
-    Private Shared Function MonthLog() As String()
-        Return File.ReadAllLines("C:\SpPhone\logs\" & Now.ToString("MM") & "calllog.csv")
-    End Function
-
-    Private Shared Function DayLog() As String()
-        Return File.ReadAllLines("C:\SpPhone\logs\" & Now.ToString("MMdd") & "calllog.csv")
-    End Function
-
     Private Shared Sub KeyDown(ByVal c As Control, ByVal key As Keys)
         c.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(key)})
     End Sub

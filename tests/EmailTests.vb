@@ -23,9 +23,9 @@ Public Class EmailTests
                  Assert.Equal({"MAIL FROM:<desk@tasphone.test>", "RCPT TO:<jane@tasphone.test>"}, server.Envelope.ToArray())
                  Assert.Contains("Subject: Your call", server.Data)
                  Assert.Contains("Please call back.", server.Data)
-                 Dim record() As String = File.ReadAllLines("C:\SpPhone\logs\" & Now.ToString("MM") & "calllog.csv")(0).Split(","c)
+                 Dim record() As String = MonthLog()(0).Split(","c)
                  Assert.Equal({"jane@tasphone.test", "0", "Your call", "E", "1"}, {record(1), record(2), record(3), record(6), record(7)})
-                 Assert.Equal(File.ReadAllLines("C:\SpPhone\logs\" & Now.ToString("MMdd") & "calllog.csv"), File.ReadAllLines("C:\SpPhone\logs\" & Now.ToString("MM") & "calllog.csv"))
+                 Assert.Equal(DayLog(), MonthLog())
              End Sub)
     End Sub
 

@@ -149,6 +149,15 @@ Public Module Phone
         c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>This month's and today's call-log records.</summary>
+    Public Function MonthLog() As String()
+        Return File.ReadAllLines("C:\SpPhone\logs\" & Now.ToString("MM") & "calllog.csv")
+    End Function
+
+    Public Function DayLog() As String()
+        Return File.ReadAllLines("C:\SpPhone\logs\" & Now.ToString("MMdd") & "calllog.csv")
+    End Function
+
     Public Function Told(ByVal main As TasPhone.MainForm) As List(Of String)
         Return main.VaxSIPUserAgentOCX.Told
     End Function
